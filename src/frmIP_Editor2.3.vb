@@ -271,7 +271,7 @@ skip:
         If Len(CheckStr) = 12 Then
             ' ポートナンバーとして設定されている場合
             If ArrTextBox_PORT(Index).Text <> "" Then
-                ArrTextBox_PORT(Index).Text = Right("000" & ArrTextBox_PORT(Index).Text, 4)
+                ArrTextBox_PORT(Index).Text = Microsoft.VisualBasic.Right("000" & ArrTextBox_PORT(Index).Text, 4)
 
                 ProcID = Comm_Init_Set(ArrTextBox_IP(Index).Text,
                                            ArrTextBox_PORT(Index).Text)

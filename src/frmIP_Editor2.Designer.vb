@@ -21,7 +21,7 @@ Partial Friend Class frmIP_Editor2
         End If
         MyBase.Dispose(Disposing)
     End Sub
-    Dim WinSock1(1) As WinSock
+    Friend WinSock1(1) As WinSock
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
     Public WithEvents mnuVersion As ToolStripMenuItem
