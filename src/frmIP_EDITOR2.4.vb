@@ -461,8 +461,8 @@ Partial Friend Class frmIP_Editor2
 		'ブロードキャストを有効にする
 		uc.EnableBroadcast = True
 		Try
-			'ブロードキャストアドレス255.255.255.255を指定
-			uc.Connect(New System.Net.IPEndPoint(System.Net.IPAddress.Broadcast, portNo))
+			' The broadcast address is the setting IPE_UDP_Broadcast/Address, by default 255.255.255.255.
+			uc.Connect(New System.Net.IPEndPoint(System.Net.IPAddress.Parse(GetSetting("SWX600", "IPE_UDP_Broadcast", "Address", "255.255.255.255")), portNo))
 			' Encoding.Default is the system ANSI code page. For the digits, hex letters, dots and
 			' dashes the command is built from, each character is one byte.
 			Dim sendBytes As Byte() = System.Text.Encoding.Default.GetBytes(msg)
