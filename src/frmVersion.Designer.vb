@@ -102,7 +102,7 @@ Partial Class frmVersion
         Me.lblVer.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
         Me.lblVer.Name = "lblVer"
         Me.lblVer.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.lblVer.Size = New System.Drawing.Size(111, 11)
+        Me.lblVer.Size = New System.Drawing.Size(111, 16)
         Me.lblVer.TabIndex = 4
         '
         'Label2
