@@ -22,12 +22,12 @@ Public Class EditorTests
         ArrTextBox_GW(8).Text = "10.0.0.1"
         Editor.Close()
 
-        ShowEditor()
+        Editor = ShowEditor()
         Assert.True(ArrCheckBox(8).Checked)
         Assert.Equal({"012", "345", "10.0.0.9", "1F90", "255.255.0.0", "10.0.0.1"},
                      {ArrTextBox_MCAddr(8).Text, ArrTextBox_MCAddrL(8).Text, ArrTextBox_IP(8).Text, ArrTextBox_PORT(8).Text, ArrTextBox_SUB(8).Text, ArrTextBox_GW(8).Text})
         Assert.False(ArrCheckBox(7).Checked)
-        Global.SWX680.My.MyProject.Forms.frmIP_Editor2.Close()
+        Editor.Close()
     End Sub
 
     <Fact>

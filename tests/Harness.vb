@@ -65,9 +65,9 @@ Friend Module Harness
     ''' Moves the focus into Box and out again, which raises its Leave event.
     ''' </summary>
     Public Sub EnterAndLeave(ByVal Box As Control)
-        Dim Editor As Form = Box.FindForm()
+        Dim Editor As frmIP_Editor2 = Box.FindForm()
         Editor.ActiveControl = Box
-        Editor.ActiveControl = Editor.Controls.OfType(Of TextBox).First(Function(Other) Other Is Editor.Controls("txtLog"))
+        Editor.ActiveControl = Editor.txtLog
         Application.DoEvents()
     End Sub
 
