@@ -19,20 +19,14 @@ Public Class PingTests
         Editor.Close()
     End Sub
 
-    <Fact>
-    Public Sub Ping_WithABadIPAddress_SaysSoAndFails()
+    <Theory>
+    <InlineData(True, "300.1.2.3", "SLOT1 : IP Address Error!")>
+    <InlineData(False, "127.0.0.1", "CheckBox is Not Checked!")>
+    Public Sub Ping_WithABadIPAddressOrOnAnUntickedSlot_SaysSoAndFails(ByVal Ticked As Boolean, ByVal IPAddress As String, ByVal Message As String)
         Dim Editor = OpenEditor()
-        UseSlot(0, "300.1.2.3")
-        Assert.Equal({"SLOT1 : IP Address Error!"}, Messages(Sub() ArrButtonPing(0).PerformClick()))
-        Assert.EndsWith("Result(Ping command) : Fail" & vbCrLf, Editor.txtLog.Text)
-        Editor.Close()
-    End Sub
-
-    <Fact>
-    Public Sub Ping_OnAnUntickedSlot_SaysSoAndFails()
-        Dim Editor = OpenEditor()
-        ArrTextBox_IP(0).Text = "127.0.0.1"
-        Assert.Equal({"CheckBox is Not Checked!"}, Messages(Sub() ArrButtonPing(0).PerformClick()))
+        ArrCheckBox(0).Checked = Ticked
+        ArrTextBox_IP(0).Text = IPAddress
+        Assert.Equal({Message}, Messages(Sub() ArrButtonPing(0).PerformClick()))
         Assert.EndsWith("Result(Ping command) : Fail" & vbCrLf, Editor.txtLog.Text)
         Editor.Close()
     End Sub
