@@ -100,8 +100,9 @@ Module Module1
         frmIP_Editor2.Timer1.Enabled = True
         frmIP_Editor2.WinSock1(socket_no).Protocol = Winsock.Protocol_Tcp
         frmIP_Editor2.WinSock1(socket_no).RemoteHost = strIPAddr
-        ' The port text is read as hexadecimal, e.g. "1F90" gives 8080.
-        frmIP_Editor2.WinSock1(socket_no).RemotePort = Val("&h" & strPort)
+        ' The port text is read as hexadecimal, e.g. "1F90" gives 8080. The trailing "&" reads it as a
+        ' Long, so "8000" to "FFFF" stay positive.
+        frmIP_Editor2.WinSock1(socket_no).RemotePort = Val("&h" & strPort & "&")
         frmIP_Editor2.WinSock1(socket_no).Connect()
         ' This loop pumps messages and ends only on Connected or when Tout_Flag turns True;
         ' Tout_Flag is cleared before Timer1 is enabled.
@@ -161,12 +162,11 @@ Module Module1
             Application.DoEvents()
 
             ' The reply counts as valid if any one of its first three characters is ESC, CR or LF.
-            If Asc(Mid(strInput, 1, 1)) = 27 Or Asc(Mid(strInput, 2, 1)) = 13 Or Asc(Mid(strInput, 3, 1)) = 10 Then
+            If Mid(strInput, 1, 1) = Chr(27) Or Mid(strInput, 2, 1) = vbCr Or Mid(strInput, 3, 1) = vbLf Then
                 Reset_ESC = 0
                 Exit For
             End If
             Reset_ESC = 1
-            Exit For
         Next
         ' Err_Msg is set only when nothing at all was received.
         If strInput = "" Then Err_Msg = "Can not Connected"
@@ -379,7 +379,7 @@ Errlabel:
         Ver = Environment.OSVersion
         If (Ver.Platform = PlatformID.Win32NT) Then
             If (Ver.Version.Major >= 6) Then
-                If (Ver.Version.Minor >= 1) Then
+                If (Ver.Version.Major > 6 Or Ver.Version.Minor >= 1) Then
                     Return True
                 Else
                     Return False

@@ -253,9 +253,8 @@ Partial Friend Class frmIP_Editor2
 				pad_num = 3
 				
 				tmp = ArrTextBox_IP(i).Text
-				' Split replaces the declared four-element array. Fewer than four dot-separated
-				' parts makes the octet indexing in the command throw, and parts past the fourth
-				' are ignored.
+				' Split replaces the declared four-element array. Parts past the fourth are ignored,
+				' and a box with fewer than four dot-separated parts is refused below.
 				targetIPAddress = tmp.Split(ch_sep)
 				
 				tmp = ArrTextBox_SUB(i).Text
@@ -268,10 +267,16 @@ Partial Friend Class frmIP_Editor2
 				' The port field is four characters, zero-padded: "1F" becomes "001F".
 				portNo = tmp.PadLeft(pad_num + 1, "0"c)
 				
-				tmp_senddata = Microsoft.VisualBasic.Left(ArrTextBox_MAC(i).Text, 2) & "-" & Mid(ArrTextBox_MAC(i).Text, 3, 2) & "-" & Mid(ArrTextBox_MAC(i).Text, 5, 2) & "-" & Microsoft.VisualBasic.Left(ArrTextBox_MCAddr(i).Text, 2) & "-" & Microsoft.VisualBasic.Right(ArrTextBox_MCAddr(i).Text, 1) & Microsoft.VisualBasic.Left(ArrTextBox_MCAddrL(i).Text, 1) & "-" & Microsoft.VisualBasic.Right(ArrTextBox_MCAddrL(i).Text, 2) & targetIPAddress(0).PadLeft(pad_num, "0"c) & "." & targetIPAddress(1).PadLeft(pad_num, "0"c) & "." & targetIPAddress(2).PadLeft(pad_num, "0"c) & "." & targetIPAddress(3).PadLeft(pad_num, "0"c) & portNo & subnetMask(0).PadLeft(pad_num, "0"c) & "." & subnetMask(1).PadLeft(pad_num, "0"c) & "." & subnetMask(2).PadLeft(pad_num, "0"c) & "." & subnetMask(3).PadLeft(pad_num, "0"c) & gateWay(0).PadLeft(pad_num, "0"c) & "." & gateWay(1).PadLeft(pad_num, "0"c) & "." & gateWay(2).PadLeft(pad_num, "0"c) & "." & gateWay(3).PadLeft(pad_num, "0"c)
+				retsts = UBound(targetIPAddress) >= 3 And UBound(subnetMask) >= 3 And UBound(gateWay) >= 3
+				If retsts Then
+					tmp_senddata = Microsoft.VisualBasic.Left(ArrTextBox_MAC(i).Text, 2) & "-" & Mid(ArrTextBox_MAC(i).Text, 3, 2) & "-" & Mid(ArrTextBox_MAC(i).Text, 5, 2) & "-" & Microsoft.VisualBasic.Left(ArrTextBox_MCAddr(i).Text, 2) & "-" & Microsoft.VisualBasic.Right(ArrTextBox_MCAddr(i).Text, 1) & Microsoft.VisualBasic.Left(ArrTextBox_MCAddrL(i).Text, 1) & "-" & Microsoft.VisualBasic.Right(ArrTextBox_MCAddrL(i).Text, 2) & targetIPAddress(0).PadLeft(pad_num, "0"c) & "." & targetIPAddress(1).PadLeft(pad_num, "0"c) & "." & targetIPAddress(2).PadLeft(pad_num, "0"c) & "." & targetIPAddress(3).PadLeft(pad_num, "0"c) & portNo & subnetMask(0).PadLeft(pad_num, "0"c) & "." & subnetMask(1).PadLeft(pad_num, "0"c) & "." & subnetMask(2).PadLeft(pad_num, "0"c) & "." & subnetMask(3).PadLeft(pad_num, "0"c) & gateWay(0).PadLeft(pad_num, "0"c) & "." & gateWay(1).PadLeft(pad_num, "0"c) & "." & gateWay(2).PadLeft(pad_num, "0"c) & "." & gateWay(3).PadLeft(pad_num, "0"c)
+				End If
 				
-				' An unchecked slot sends nothing and is logged as Error.
-				If ArrCheckBox(i).Checked Then
+				' A slot with a box of fewer than four parts, or an unchecked slot, sends nothing and is
+				' logged as Error.
+				If Not retsts Then
+					MsgBox("SLOT" & CStr(i + 1) & " : IP Address Error!", MsgBoxStyle.Critical, "Data Set")
+				ElseIf ArrCheckBox(i).Checked Then
 					retsts = SendBroadcastMessage(tmp_senddata)
 				Else
 					MsgBox("Check box is Not Checked!")
@@ -370,7 +375,14 @@ Partial Friend Class frmIP_Editor2
 				
 				tmp = ArrTextBox_PORT(i).Text
 				portNo = tmp.PadLeft(pad_num + 1, "0"c)
-				tmp_senddata = tmp_senddata & Microsoft.VisualBasic.Left(ArrTextBox_MAC(i).Text, 2) & "-" & Mid(ArrTextBox_MAC(i).Text, 3, 2) & "-" & Mid(ArrTextBox_MAC(i).Text, 5, 2) & "-" & Microsoft.VisualBasic.Left(ArrTextBox_MCAddr(i).Text, 2) & "-" & Microsoft.VisualBasic.Right(ArrTextBox_MCAddr(i).Text, 1) & Microsoft.VisualBasic.Left(ArrTextBox_MCAddrL(i).Text, 1) & "-" & Microsoft.VisualBasic.Right(ArrTextBox_MCAddrL(i).Text, 2) & targetIPAddress(0).PadLeft(pad_num, "0"c) & "." & targetIPAddress(1).PadLeft(pad_num, "0"c) & "." & targetIPAddress(2).PadLeft(pad_num, "0"c) & "." & targetIPAddress(3).PadLeft(pad_num, "0"c) & portNo & subnetMask(0).PadLeft(pad_num, "0"c) & "." & subnetMask(1).PadLeft(pad_num, "0"c) & "." & subnetMask(2).PadLeft(pad_num, "0"c) & "." & subnetMask(3).PadLeft(pad_num, "0"c) & gateWay(0).PadLeft(pad_num, "0"c) & "." & gateWay(1).PadLeft(pad_num, "0"c) & "." & gateWay(2).PadLeft(pad_num, "0"c) & "." & gateWay(3).PadLeft(pad_num, "0"c)
+				' A slot with an IP, subnet or gateway box of fewer than four parts is left out and
+				' unticked, as a bad entry is on leaving its box, so it is not pinged either.
+				If UBound(targetIPAddress) < 3 Or UBound(subnetMask) < 3 Or UBound(gateWay) < 3 Then
+					MsgBox("SLOT" & CStr(i + 1) & " : IP Address Error!", MsgBoxStyle.Critical, "Data Set")
+					ArrCheckBox(i).Checked = False
+				Else
+					tmp_senddata = tmp_senddata & Microsoft.VisualBasic.Left(ArrTextBox_MAC(i).Text, 2) & "-" & Mid(ArrTextBox_MAC(i).Text, 3, 2) & "-" & Mid(ArrTextBox_MAC(i).Text, 5, 2) & "-" & Microsoft.VisualBasic.Left(ArrTextBox_MCAddr(i).Text, 2) & "-" & Microsoft.VisualBasic.Right(ArrTextBox_MCAddr(i).Text, 1) & Microsoft.VisualBasic.Left(ArrTextBox_MCAddrL(i).Text, 1) & "-" & Microsoft.VisualBasic.Right(ArrTextBox_MCAddrL(i).Text, 2) & targetIPAddress(0).PadLeft(pad_num, "0"c) & "." & targetIPAddress(1).PadLeft(pad_num, "0"c) & "." & targetIPAddress(2).PadLeft(pad_num, "0"c) & "." & targetIPAddress(3).PadLeft(pad_num, "0"c) & portNo & subnetMask(0).PadLeft(pad_num, "0"c) & "." & subnetMask(1).PadLeft(pad_num, "0"c) & "." & subnetMask(2).PadLeft(pad_num, "0"c) & "." & subnetMask(3).PadLeft(pad_num, "0"c) & gateWay(0).PadLeft(pad_num, "0"c) & "." & gateWay(1).PadLeft(pad_num, "0"c) & "." & gateWay(2).PadLeft(pad_num, "0"c) & "." & gateWay(3).PadLeft(pad_num, "0"c)
+				End If
 			End If
 		Next 
 		

@@ -277,6 +277,7 @@ skip:
                                            ArrTextBox_PORT(Index).Text)
 
                 If ProcID <> 0 Then GoTo error_proc
+                ComChk_flag = True
 
                 ProcID = Reset_ESC(ArrTextBox_IP(Index).Text,
                                         ArrTextBox_PORT(Index).Text)

@@ -36,12 +36,15 @@ Public Class SetTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub Set_OnAnUntickedSlot_SaysSoAndSendsNothing()
+    <Theory>
+    <InlineData(False, "127.0.0.1", "Check box is Not Checked!")>
+    <InlineData(True, "", "SLOT1 : IP Address Error!")>
+    Public Sub Set_OnAnUntickedSlotOrABoxOfFewerThanFourParts_SaysSoAndSendsNothing(ByVal Ticked As Boolean, ByVal Gateway As String, ByVal Message As String)
         Using Unit As New UdpClient(New IPEndPoint(IPAddress.Loopback, 9000))
             Dim Editor = OpenWithSlot1()
-            ArrCheckBox(0).Checked = False
-            Assert.Equal({"Check box is Not Checked!"}, Messages(Sub() ArrButtonSet(0).PerformClick()))
+            ArrCheckBox(0).Checked = Ticked
+            ArrTextBox_GW(0).Text = Gateway
+            Assert.Equal({Message}, Messages(Sub() ArrButtonSet(0).PerformClick()))
             Assert.EndsWith("Error" & vbNewLine, Editor.txtLog.Text)
             Assert.Equal(0, Unit.Available)
             Editor.Close()
@@ -49,15 +52,18 @@ Public Class SetTests
     End Sub
 
     <Fact>
-    Public Sub SetAll_SendsTheTickedSlotsInOneDatagram_ThenPingsEach()
+    Public Sub SetAll_SendsTheTickedSlotsInOneDatagram_LeavingOutABoxOfFewerThanFourParts_ThenPingsEach()
         Using Unit As New UdpClient(New IPEndPoint(IPAddress.Loopback, 9000))
             Dim Editor = OpenWithSlot1()
             UseSlot(2, "127.0.0.3")
             ArrTextBox_MCAddr(2).Text = "678"
             ArrTextBox_MCAddrL(2).Text = "9AB"
             ArrTextBox_GW(2).Text = "127.0.0.3"
-            Editor.cmdAllSet_IP.PerformClick()
+            UseSlot(4, "127.0.0.5")
+            ArrTextBox_GW(4).Text = ""
+            Assert.Equal({"SLOT5 : IP Address Error!"}, Messages(Sub() Editor.cmdAllSet_IP.PerformClick()))
             Assert.Equal(Slot1 & "D0-0A-AB-67-89-AB127.000.000.0031000255.255.255.000127.000.000.003", Received(Unit))
+            Assert.False(ArrCheckBox(4).Checked)
             Dim Total As String = Editor.txtLog.Text.Substring(Editor.txtLog.Text.IndexOf("Total RESULT"))
             Assert.Contains("<SLOT 1:  IP(127.0.0.1)> is Set Finished", Total)
             Assert.Contains("<SLOT 3:  IP(127.0.0.3)> is Set Finished", Total)
