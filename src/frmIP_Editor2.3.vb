@@ -479,7 +479,7 @@ error_proc:
                 If Flag = True Then
                     ArrTextBox_IP(IDX).BackColor = Color.White
                     ArrTextBox_IP(IDX).Text = IPAddress
-                    ArrTextBox_GW(IDX).Text = ArrTextBox_IP(IDX).Text ' GWが未設定の場合はIPアドレスと同じ
+                    If ArrTextBox_GW(IDX).Text = "" Then ArrTextBox_GW(IDX).Text = ArrTextBox_IP(IDX).Text ' GWが未設定の場合はIPアドレスと同じ
                 Else
                     MsgBox("Check The SLOT" + CStr(IDX + 1) + ":IP input" + IPAddress)
                     ArrTextBox_IP(IDX).BackColor = Color.Magenta

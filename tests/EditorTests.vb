@@ -45,7 +45,7 @@ Public Class EditorTests
                                   EnterAndLeave(ArrTextBox_GW(0))
                               End Sub))
         Assert.Equal("192.168.0.10", ArrTextBox_IP(0).Text)
-        Assert.Equal("192.168.0.10", ArrTextBox_GW(0).Text)
+        Assert.Equal("192.168.0.1", ArrTextBox_GW(0).Text)
         Assert.Equal("005", ArrTextBox_MCAddr(0).Text)
         Assert.Equal("0b3", ArrTextBox_MCAddrL(0).Text)
         Editor.Close()
