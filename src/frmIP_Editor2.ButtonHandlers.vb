@@ -57,7 +57,7 @@ Partial Friend Class frmIP_Editor2
 					ArrTextBox_MCAddr(i).Text = ArrTextBox_MCAddr(i).Text.PadLeft(3, "0"c)
 					System.Windows.Forms.Application.DoEvents()
 					
-					tmp = ARrTextBox_MCAddr(i).Text
+					tmp = ArrTextBox_MCAddr(i).Text
 					
 					' Split as two digits plus one. The set command puts the last digit together
 					' with the first digit of the production-order box to form one MAC byte.
@@ -141,7 +141,7 @@ Partial Friend Class frmIP_Editor2
 					ArrTextBox_MCAddrL(i).Text = ArrTextBox_MCAddrL(i).Text.PadLeft(3, "0"c)
 					System.Windows.Forms.Application.DoEvents()
 					
-					tmp = ARrTextBox_MCAddrL(i).Text
+					tmp = ArrTextBox_MCAddrL(i).Text
 					
 					' Split as one digit plus two, the mirror of the identification code. With
 					' "B34", "B" goes to the shared byte and "34" becomes the last byte.
@@ -613,7 +613,7 @@ Partial Friend Class frmIP_Editor2
 		Exec_Flag = False
 	End Sub
 	
-	Private Sub ButtonClickCchekAll(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub ButtonClickCchkAll(ByVal sender As System.Object, ByVal e As System.EventArgs)
 		
 		Dim retsts As Boolean
 		Dim all_sts As Boolean

@@ -226,14 +226,14 @@ ParamError:
         Get_Address = ""
     End Function
 
-    Private Sub frmIP_Editor2__FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmIP_Editor2_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Closing is refused while Exec_Flag is True.
         If Exec_Flag = True Then
             e.Cancel = True
         End If
     End Sub
 
-    Private Sub Form1_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
+    Private Sub frmIP_Editor2_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
         Me.SuspendLayout()
         ' When minimized the client area shrinks to nothing, which would scale controls and fonts
         ' towards zero.

@@ -397,8 +397,8 @@ error_proc:
         For Each Btn As Button In ArrButtonCchk
             AddHandler Btn.Click, AddressOf ButtonClickCchk
         Next
-        ' 全通信ボタンのクリックイベント追加（ButtonClickCchekAll）
-        AddHandler Me.cmdAllComCheck.Click, AddressOf ButtonClickCchekAll
+        ' 全通信ボタンのクリックイベント追加（ButtonClickCchkAll）
+        AddHandler Me.cmdAllComCheck.Click, AddressOf ButtonClickCchkAll
 
         ' IPアドレス入力項目のフォーカスが離れたときのイベント追加＆チェック（txtLeaveIP）
         For Each txt As TextBox In ArrTextBox_IP
