@@ -24,7 +24,6 @@ Partial Friend Class frmIP_Editor2
 		Dim tmp As String
 		Dim tmp1 As String
 		Dim tmp2 As String
-		Dim num2 As Integer
 		Dim num3 As Integer
 		Dim i As Integer
 		Dim checkcnt As Integer
@@ -112,7 +111,6 @@ Partial Friend Class frmIP_Editor2
 		Dim tmp As String
 		Dim tmp1 As String
 		Dim tmp2 As String
-		Dim num2 As Integer
 		Dim num3 As Integer
 		Dim i As Integer
 		Dim checkcnt As Integer
@@ -229,8 +227,6 @@ Partial Friend Class frmIP_Editor2
 	Private Sub ButtonClickSet(ByVal sender As System.Object, ByVal e As System.EventArgs)
 		
 		Dim tmp As String
-		Dim step1 As String
-		Dim all_str As String
 		Dim targetIPAddress(3) As String
 		Dim subnetMask(3) As String
 		Dim gateWay(3) As String
@@ -340,8 +336,6 @@ Partial Friend Class frmIP_Editor2
 	Private Sub ButtonClickSetAll(ByVal sender As System.Object, ByVal e As System.EventArgs)
 		
 		Dim tmp As String
-		Dim step1 As String
-		Dim all_str As String
 		Dim targetIPAddress(3) As String
 		Dim subnetMask(3) As String
 		Dim gateWay(3) As String

@@ -7,8 +7,7 @@ Partial Friend Class frmIP_Editor2
     ''' the boxes always hold upper-case hex.
     ''' </summary>
     Private Sub txtIPAddr_MCAddr_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtIPAddr_MCAddr.KeyPress, _txtIPAddr_MCAddr_00.KeyPress, _txtIPAddr_MCAddr_01.KeyPress, _txtIPAddr_MCAddr_10.KeyPress, _txtIPAddr_MCAddr_11.KeyPress, _txtIPAddr_MCAddr_20.KeyPress, _txtIPAddr_MCAddr_21.KeyPress, _txtIPAddr_MCAddr_30.KeyPress, _txtIPAddr_MCAddr_31.KeyPress, _txtIPAddr_MCAddr_40.KeyPress, _txtIPAddr_MCAddr_41.KeyPress, _txtIPAddr_MCAddr_50.KeyPress, _txtIPAddr_MCAddr_51.KeyPress, _txtIPAddr_MCAddr_60.KeyPress, _txtIPAddr_MCAddr_61.KeyPress, _txtIPAddr_MCAddr_70.KeyPress, _txtIPAddr_MCAddr_71.KeyPress, _txtIPAddr_MCAddr_80.KeyPress, _txtIPAddr_MCAddr_81.KeyPress
-        Dim eventDetails As System.Windows.Forms.KeyPressEventArgs = eventArgs
-        Dim KeyAscii As Short = Asc(eventDetails.KeyChar)
+        Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
         Select Case KeyAscii
             Case 48 To 57

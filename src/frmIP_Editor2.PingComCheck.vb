@@ -23,8 +23,6 @@ Partial Friend Class frmIP_Editor2
         Dim ResultPing As Boolean
         Dim PingStr As String
 
-        Dim IPAddr As String
-
         Call Control_Button_IP(False)
         Call Control_Chkbox_IP(False)
         Call Control_TextBox_IP(False)
@@ -51,9 +49,6 @@ Partial Friend Class frmIP_Editor2
         Path = strAtpWork & "\SWX600\temp.txt"
 
         If Dir(Path, FileAttribute.Hidden) <> "" Then Call Delete_File(Path)
-
-        IPAddr = strIPAddr
-        Dim Count As Integer = CountChar(IPAddr, "."c)
 
 
         strPingCmd = "Ping " & strIPAddr & " >> " & """" & Path & """"
