@@ -88,8 +88,6 @@ Module Module1
 
 
     Public Function Comm_Init_Set(ByRef strIPAddr As String, ByRef strPort As String) As Short
-        Dim i As Short
-
         ' Errors are ignored here, so the result stays 1 unless the socket actually reaches
         ' Connected.
         On Error Resume Next
@@ -123,7 +121,6 @@ Module Module1
         Dim i As Short
         Dim strKey As String
         Dim intRto As Short
-        Dim flag As Boolean
         Dim intRetry As Short
 
         On Error Resume Next

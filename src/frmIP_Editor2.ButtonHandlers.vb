@@ -230,7 +230,6 @@ Partial Friend Class frmIP_Editor2
 		Dim targetIPAddress(3) As String
 		Dim subnetMask(3) As String
 		Dim gateWay(3) As String
-		Dim socketMode(1) As String
 		Dim portNo As String
 		Dim tmp_senddata As String
 		Dim retsts As Boolean
@@ -339,7 +338,6 @@ Partial Friend Class frmIP_Editor2
 		Dim targetIPAddress(3) As String
 		Dim subnetMask(3) As String
 		Dim gateWay(3) As String
-		Dim socketMode(1) As String
 		Dim portNo As String
 		Dim tmp_senddata As String
 		Dim retsts As Boolean

@@ -208,7 +208,7 @@ skip:
         Exec_Flag = True
 
         For Index = 0 To 8
-            If chkSlot_ComCheck(Index).CheckState = 1 Then ComResp = Exec_ComCheck(Index)
+            If chkSlot_ComCheck(Index).CheckState = CheckState.Checked Then ComResp = Exec_ComCheck(Index)
         Next
 
         If ComResp = True Then Call MsgBox("Communication Check is finished.", MsgBoxStyle.Information, "Communication Check")
