@@ -244,7 +244,7 @@ Partial Friend Class frmIP_Editor2
 		num = UBound(ArrButtonSet)
 		For i = 0 To num
 			If sender Is ArrButtonSet(i) Then
-				ch_sep = CChar(".")
+				ch_sep = "."c
 				pad_num = 3
 				
 				tmp = ArrTextBox_IP(i).Text
@@ -346,7 +346,7 @@ Partial Friend Class frmIP_Editor2
 		Dim num As Integer
 		Dim pad_num As Integer
 		
-		ch_sep = CChar(".")
+		ch_sep = "."c
 		pad_num = 3
 		
 		Exec_Flag = True
@@ -451,7 +451,7 @@ Partial Friend Class frmIP_Editor2
 		Dim pad_num As Integer
 		
 		portNo = 9000
-		ch_sep = CChar(".")
+		ch_sep = "."c
 		pad_num = 3
 		retsts = True
 		
