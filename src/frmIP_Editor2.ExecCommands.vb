@@ -343,6 +343,8 @@ error_proc:
 
     End Function
 
+    ' Builds the control arrays that frmIP_Editor2_Load then fills. Load handlers run in the order of their
+    ' files' names, so this file must sort before frmIP_Editor2.SetAndPing.vb.
     Private Sub frmCtrlIdx_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim i As Integer
 
